@@ -179,6 +179,145 @@ Public Class Lingo
     End Sub
 
 
+    ''' <summary>
+    ''' Gives every cell of a board column (A to G) the blue tile of a letter column.
+    ''' </summary>
+    Private Sub KleurKolom(kolom As String)
+        For i As Integer = 1 To 5
+            TryCast(Me.Controls("pb_" & kolom & i.ToString), PictureBox).Image = graphics.pb_blue_gradient.Image
+        Next
+    End Sub
+
+    ' The board for 5, 6 or 7 letters: B–F, B–G or A–G blue, the other columns dark. MaxLength
+    ' follows, or the designer's 5 would refuse every longer answer.
+    Private Sub Setup5Woorden()
+        InitBoard()
+        txt_woord.MaxLength = 5
+    End Sub
+
+    Private Sub Setup6Woorden()
+        InitBoard()
+        KleurKolom("G")
+        txt_woord.MaxLength = 6
+    End Sub
+
+    Private Sub Setup7Woorden()
+        Setup6Woorden()
+        KleurKolom("A")
+        txt_woord.MaxLength = 7
+    End Sub
+
+    Private Sub New5Woord()
+        Setup5Woorden()
+        NieuwWoord("B")
+    End Sub
+
+    Private Sub New6Woord()
+        Setup6Woorden()
+        NieuwWoord("B")
+    End Sub
+
+    Private Sub New7Woord()
+        Setup7Woorden()
+        NieuwWoord("A")
+    End Sub
+
+    ''' <summary>
+    ''' Picks a random word of the current list into LingoWoord and gives its first letter on the
+    ''' first cell of row 1, as PrintResultaat shows a Goed letter, with lbl_letter1 (CurrenLetter
+    ''' starts at 1, so the rows begin at lbl_letter2).
+    ''' </summary>
+    Private Sub NieuwWoord(kolom As String)
+        Randomize()
+        LingoWoord = CurrentWordArray(CInt(Math.Floor(CurrentWordArray.Length * Rnd())))
+
+        Dim pb As PictureBox = TryCast(Me.Controls("pb_" & kolom & "1"), PictureBox)
+        Dim lbl As Label = graphics.lbl_letter1
+
+        pb.Image = graphics.pb_red_gradient.Image
+        lbl.Text = LingoWoord.Substring(0, 1)
+        If lbl.Text = "I" Then
+            lbl.TextAlign = ContentAlignment.TopCenter
+        End If
+        lbl.Parent = pb
+        lbl.Location = New Point(0, 0)
+        lbl.Visible = True
+        lbl.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' Puts every letter label that was moved onto the board back on the graphics form, hidden, so
+    ''' that PrintResultaat finds it in graphics.Controls again.
+    ''' </summary>
+    Private Sub HerstelLetterParent()
+        For Each pb As PictureBox In Me.Controls.OfType(Of PictureBox)()
+            For Each lbl As Label In pb.Controls.OfType(Of Label)().ToList()
+                lbl.Visible = False
+                lbl.Parent = graphics
+            Next
+        Next
+    End Sub
+
+    Private Sub MeldStatus(text As String)
+        lbl_status.Items("status").Text = text
+    End Sub
+
+    Private Sub LeegStatus()
+        MeldStatus("")
+    End Sub
+
+    Private Sub SetStageTitle()
+        lbl_stage_title.Text = "Stage " & Stadium.ToString & ": " & (Stadium + 4).ToString & " letter words"
+    End Sub
+
+    ''' <summary>
+    ''' CurrentCulture from the Culture setting, shown in cmb_culture and pb_flag.
+    ''' </summary>
+    Private Sub InitCulture()
+        CurrentCulture = My.Settings.Culture
+        If CurrentCulture = "nl" Then
+            cmb_culture.SelectedItem = "Dutch Words"
+            pb_flag.Image = graphics.pb_nl.Image
+        Else
+            cmb_culture.SelectedItem = "English Words"
+            pb_flag.Image = graphics.pb_en.Image
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Deals a new card: 25 different balls from ListEven or ListUnEven, chosen at random, on
+    ''' pb_lingo0 to pb_lingo24 and in LingoArray. Eight cells are marked at once; the balls of the
+    ''' other 17 go into Ballenbak.
+    ''' </summary>
+    Private Sub VulLingoScreen()
+        Randomize()
+
+        Dim lijst As ImageList = If(Rnd() < 0.5, ListEven, ListUnEven)
+        Dim ballen As List(Of String) = lijst.Images.Keys.Cast(Of String)().ToList()
+        Dim cellen As New List(Of Integer)
+        Dim k As Integer
+
+        For i As Integer = 0 To 24
+            k = CInt(Math.Floor(ballen.Count * Rnd()))
+            LingoArray(i).pb_name = "pb_lingo" & i.ToString
+            LingoArray(i).ball_name = ballen(k)
+            LingoArray(i).IsGeel = False
+            TryCast(Me.Controls(LingoArray(i).pb_name), PictureBox).Image = lijst.Images(ballen(k))
+            ballen.RemoveAt(k)
+            cellen.Add(i)
+        Next
+
+        For n As Integer = 1 To 8
+            k = cellen(CInt(Math.Floor(cellen.Count * Rnd())))
+            LingoArray(k).IsGeel = True
+            TryCast(Me.Controls(LingoArray(k).pb_name), PictureBox).Image = graphics.pb_bal_geel40.Image
+            cellen.Remove(k)
+        Next
+
+        Ballenbak = cellen.Select(Function(c) LingoArray(c)).ToArray()
+        pb_ballenbak.Image = graphics.pb_ballenbak17.Image
+    End Sub
+
     Private Sub Lingo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' While FormIstarting is True, the culture handler does nothing, so selection changes made
@@ -261,7 +400,7 @@ Public Class Lingo
     ''' position 4 is Goed in the first pass, so the T at position 1 finds no T left and is Fout,
     ''' while A, S and E are Misplaatst.
     ''' </summary>
-    Private Sub CheckWoord(Guess As String)
+    Friend Sub CheckWoord(Guess As String)
 
         ' check the word that is in Guess...
 
@@ -349,7 +488,7 @@ Public Class Lingo
     ''' Colours row CurrentRij from the WoordArray statuses and moves one graphics label onto each
     ''' Goed or Misplaatst cell. CheckWoord must have run for the same word first.
     ''' </summary>
-    Private Sub PrintResultaat(Guess As String)
+    Friend Sub PrintResultaat(Guess As String)
 
         Dim strLetter As String
         Dim strLengte As Integer
