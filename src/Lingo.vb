@@ -232,13 +232,22 @@ Public Class Lingo
         LingoWoord = CurrentWordArray(CInt(Math.Floor(CurrentWordArray.Length * Rnd())))
 
         Dim pb As PictureBox = TryCast(Me.Controls("pb_" & kolom & "1"), PictureBox)
-        Dim lbl As Label = graphics.lbl_letter1
-
         pb.Image = graphics.pb_red_gradient.Image
-        lbl.Text = LingoWoord.Substring(0, 1)
-        If lbl.Text = "I" Then
+        ToonLetter(graphics.lbl_letter1, pb, LingoWoord.Substring(0, 1))
+    End Sub
+
+    ''' <summary>
+    ''' Shows letter with lbl on the board cell pb.
+    ''' </summary>
+    Private Sub ToonLetter(lbl As Label, pb As PictureBox, letter As String)
+        lbl.Text = letter
+
+        If letter = "I" Then
             lbl.TextAlign = ContentAlignment.TopCenter
         End If
+
+        ' Re-parenting moves the label off the graphics form onto this cell, so each
+        ' lbl_letterN can show on only one cell at a time.
         lbl.Parent = pb
         lbl.Location = New Point(0, 0)
         lbl.Visible = True
@@ -532,18 +541,7 @@ Public Class Lingo
                         MsgBox("Hij gaat klappen op lbl_letter" & Trim(CurrenLetter.ToString))
                     End If
 
-                    lbl.Text = strLetter
-
-                    If strLetter = "I" Then
-                        lbl.TextAlign = ContentAlignment.TopCenter
-                    End If
-
-                    ' Re-parenting moves the label off the graphics form onto this cell, so each
-                    ' lbl_letterN can show on only one cell at a time.
-                    lbl.Parent = pb
-                    lbl.Location = New Point(0, 0)
-                    lbl.Visible = True
-                    lbl.BringToFront()
+                    ToonLetter(lbl, pb, strLetter)
 
                 Case "Misplaatst"
 
@@ -557,16 +555,7 @@ Public Class Lingo
                         MsgBox("Hij gaat klappen op lbl_letter" & Trim(CurrenLetter.ToString))
                     End If
 
-                    lbl.Text = strLetter
-
-                    If strLetter = "I" Then
-                        lbl.TextAlign = ContentAlignment.TopCenter
-                    End If
-
-                    lbl.Parent = pb
-                    lbl.Location = New Point(0, 0)
-                    lbl.Visible = True
-                    lbl.BringToFront()
+                    ToonLetter(lbl, pb, strLetter)
 
                 Case "Fout"
 
