@@ -101,7 +101,7 @@ Module LingoMod
     Public Sub SetCurrentWordArray()
         Dim lengte As Integer = Math.Max(Stadium, 1) + 4
         Dim pad As String = IO.Path.Combine(My.Application.Info.DirectoryPath, CurrentCulture & lengte.ToString & ".txt")
-        CurrentWordArray = IO.File.ReadAllLines(pad).Where(Function(w) w <> "").ToArray()
+        CurrentWordArray = IO.File.ReadAllLines(pad)
     End Sub
 
     Public Sub Play_BlueBall()
