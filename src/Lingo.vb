@@ -225,7 +225,7 @@ Public Class Lingo
     ''' <summary>
     ''' Picks a random word of the current list into LingoWoord and gives its first letter on the
     ''' first cell of row 1, as PrintResultaat shows a Goed letter, with lbl_letter1 (CurrenLetter
-    ''' starts at 1, so the rows begin at lbl_letter2).
+    ''' starts at 1, so the rows begin at lbl_letter2). It shows until row 1 is printed.
     ''' </summary>
     Private Sub NieuwWoord(kolom As String)
         Randomize()

@@ -86,6 +86,8 @@ Module LingoMod
             ' The form's PrintResultaat takes its row from CurrentRij; btn_enter_Click raises
             ' CurrentRij itself afterwards.
             CurrentRij += 1
+            ' The given first letter (lbl_letter1) gives way to the row that is printed over it.
+            My.Forms.graphics.lbl_letter1.Visible = False
             My.Forms.Lingo.PrintResultaat(Guess)
             CurrentRij -= 1
         Else

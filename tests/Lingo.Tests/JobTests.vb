@@ -55,19 +55,23 @@ Public Class JobTests
         Assert.Equal(0, CurrentRij)
         Assert.Empty(f.lst_guesses.Items)
 
+        Antwoord(f, "TASTE")
+        Assert.Equal(".ASTE", Rij(f, 1))
+        Assert.Same(g.pb_blue_gradient_point.Image, f.pb_B1.Image)
+
         Antwoord(f, "HOTEL")
-        Assert.Equal("H.TE.", Rij(f, 1))
-        Assert.Same(g.pb_red_gradient.Image, f.pb_B1.Image)
-        Assert.Same(g.pb_blue_gradient_point.Image, f.pb_C1.Image)
-        Assert.Same(g.pb_yellow_gradient_cirkel.Image, f.pb_D1.Image)
-        Assert.Equal({"HOTEL"}, f.lst_guesses.Items.Cast(Of String)())
+        Assert.Equal("H.TE.", Rij(f, 2))
+        Assert.Same(g.pb_red_gradient.Image, f.pb_B2.Image)
+        Assert.Same(g.pb_blue_gradient_point.Image, f.pb_C2.Image)
+        Assert.Same(g.pb_yellow_gradient_cirkel.Image, f.pb_D2.Image)
+        Assert.Equal({"TASTE", "HOTEL"}, f.lst_guesses.Items.Cast(Of String)())
         Assert.Equal("Incorrect, try again", f.status.Text)
 
         Antwoord(f, "HEATS")
-        Assert.Equal(20, Score)
-        Assert.Equal("20", f.txt_score.Text)
+        Assert.Equal(15, Score)
+        Assert.Equal("15", f.txt_score.Text)
         Assert.True(WaitingToPickBall)
-        Assert.Equal("HEATS", Rij(f, 2))
+        Assert.Equal("HEATS", Rij(f, 3))
     End Sub
 
     <Fact>

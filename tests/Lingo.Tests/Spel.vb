@@ -74,10 +74,11 @@ Module Spel
     End Sub
 
     ''' <summary>
-    ''' The letters shown on board row r, columns B to F; "." where no letter is shown.
+    ''' The letters shown on board row r, columns B to F; "." where no letter is shown. A hidden
+    ''' label shows nothing.
     ''' </summary>
     Function Rij(f As Lingo, r As Integer) As String
-        Return String.Concat("BCDEF".Select(Function(k) If(f.Controls("pb_" & k & r).Controls.OfType(Of Label)().FirstOrDefault()?.Text, ".")))
+        Return String.Concat("BCDEF".Select(Function(k) If(f.Controls("pb_" & k & r).Controls.OfType(Of Label)().FirstOrDefault(Function(l) l.Visible)?.Text, ".")))
     End Function
 
     ''' <summary>
