@@ -616,6 +616,10 @@ Public Class Lingo
                     MeldStatus("All Levels Completed. Game Over")
                     MsgBox("All Levels Completed. Game Over")
                     GameInSession = False
+                    ' As before the first game: no answer until Start New Game, or the solved
+                    ' word would score again.
+                    btn_enter.Enabled = False
+                    txt_woord.Enabled = False
                 Else
                     WantedAction = "NextLevel"
                     MeldStatus("Bingo! Please Press 'Continue..' to goto the next level")

@@ -76,6 +76,12 @@ Public Class RuleTests
         Assert.Equal("All Levels Completed. Game Over", melding)
         Assert.False(GameInSession)
         Assert.False(f.btn_continue.Visible)
+        ' The answer box is shut until a new game, so the solved word cannot score again.
+        Dim eind As Integer = Score
+        LingoWoord = "ABSTAIN"
+        Antwoord(f, "ABSTAIN")
+        Assert.Equal(eind, Score)
+        Assert.False(f.txt_woord.Enabled)
     End Sub
 
 End Class
