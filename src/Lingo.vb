@@ -413,13 +413,13 @@ Public Class Lingo
 
         ' check the word that is in Guess...
 
-        Dim strLengte As String
+        Dim intLengte As Integer
         Dim Lingo As String
         Dim i As Integer
         Dim strLetter As String
         Dim intIndex As Integer
 
-        strLengte = Len(Guess)
+        intLengte = Len(Guess)
 
         ' set all status to unchecked & fill array with gusssed word
 
@@ -427,7 +427,7 @@ Public Class Lingo
 
         ResetWoordArray()
 
-        For i = 0 To strLengte - 1
+        For i = 0 To intLengte - 1
 
             WoordArray(i).Letter = Guess.Substring(i, 1)
 
@@ -435,7 +435,7 @@ Public Class Lingo
 
         '  First step: Find the correct letters with correct position..
 
-        For i = 0 To strLengte - 1
+        For i = 0 To intLengte - 1
 
             strLetter = Lingo.Substring(i, 1)
 
@@ -458,7 +458,7 @@ Public Class Lingo
         ' no check for incorrect letters in incorrect position versus the poor 
         ' even excistence of any letters... (for the moment)
 
-        For i = 0 To strLengte - 1
+        For i = 0 To intLengte - 1
 
             If Not WoordArray(i).Checked Then
                 ' InStr gives 0 when the letter is absent or every copy of it was consumed
@@ -479,7 +479,7 @@ Public Class Lingo
 
         ' now determine all incorrect letters remaining..
 
-        For i = 0 To strLengte - 1
+        For i = 0 To intLengte - 1
 
             If Not WoordArray(i).Checked Then
 
@@ -500,27 +500,25 @@ Public Class Lingo
     Friend Sub PrintResultaat(Guess As String)
 
         Dim strLetter As String
-        Dim strLengte As Integer
+        Dim intLengte As Integer
         Dim i As Integer
-        Dim letterParent As Integer
+        Dim letterColumn As Integer
 
 
-        strLengte = Len(LingoWoord)
+        intLengte = Len(LingoWoord)
 
         ' Board columns run A to G. 5- and 6-letter words start at B (B–F, B–G), and 7-letter
         ' words use all of A–G.
-        Select Case strLengte
+        Select Case intLengte
             Case 5
-                letterParent = 66 ' B
+                letterColumn = 66 ' B
             Case 6
-                letterParent = 66 ' B
+                letterColumn = 66 ' B
             Case 7
-                letterParent = 65 ' A
+                letterColumn = 65 ' A
         End Select
 
-        Dim letterColumn As Integer = letterParent
-
-        For i = 0 To strLengte - 1
+        For i = 0 To intLengte - 1
 
             ' CurrenLetter is raised before use, so a run starting at 1 begins with lbl_letter2.
             ' The replay of four guesses plus the answer reaches lbl_letter36 for a 7-letter word
@@ -533,12 +531,12 @@ Public Class Lingo
                 Case "Goed"
 
                     Dim pb As PictureBox = TryCast(Me.Controls("pb_" & Chr(letterColumn) & CurrentRij.ToString), PictureBox)
-                    Dim lbl As Label = TryCast(graphics.Controls("lbl_letter" & Trim(CurrenLetter.ToString)), Label)
+                    Dim lbl As Label = TryCast(graphics.Controls("lbl_letter" & CurrenLetter.ToString), Label)
 
                     pb.Image = graphics.pb_red_gradient.Image
 
                     If lbl Is Nothing Then
-                        MsgBox("Hij gaat klappen op lbl_letter" & Trim(CurrenLetter.ToString))
+                        MsgBox("Hij gaat klappen op lbl_letter" & CurrenLetter.ToString)
                     End If
 
                     ToonLetter(lbl, pb, strLetter)
@@ -552,7 +550,7 @@ Public Class Lingo
                     Dim lbl As Label = TryCast(graphics.Controls("lbl_letter" & CurrenLetter.ToString), Label)
 
                     If lbl Is Nothing Then
-                        MsgBox("Hij gaat klappen op lbl_letter" & Trim(CurrenLetter.ToString))
+                        MsgBox("Hij gaat klappen op lbl_letter" & CurrenLetter.ToString)
                     End If
 
                     ToonLetter(lbl, pb, strLetter)
