@@ -1098,7 +1098,6 @@ Public Class Lingo
                         wSelectedBall = Ballenbak(index).ball_name
                         pb.BringToFront()
                         pb.Image = graphics.pb_bal_geel40.Image
-                        pb.BringToFront()
                         Application.DoEvents()
                         Play_BlueBall()
                         ' The list is rebuilt into Ballenbak one shorter, so a drawn ball can
@@ -1237,7 +1236,7 @@ Public Class Lingo
     Private Sub ResetHighScoreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ResetHighScoreToolStripMenuItem.Click
         If MsgBox("Please confirm reset to zero of High Score", MsgBoxStyle.OkCancel Or MsgBoxStyle.Information, "Lingo Says:") = MsgBoxResult.Ok Then
             ' Stored as text because the setting is read back with CInt.
-            My.Settings.High_Score = CStr(0)
+            My.Settings.High_Score = "0"
             txt_high_score.Text = "0"
             My.Settings.Save()
         End If
