@@ -1,7 +1,7 @@
 ''' <summary>
-''' One test for each job the program does, through its own forms and handlers.
+''' One test for each thing a player does, through the program's own forms and handlers.
 ''' </summary>
-Public Class JobTests
+Public Class PlayTests
 
     <Fact>
     Public Sub StartShowsFiveLetterBoardHighScoreAndLanguage()

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The rules that the jobs rest on.
+''' The rules that play rests on.
 ''' </summary>
 Public Class RuleTests
 
